@@ -1,0 +1,48 @@
+Imports Microsoft.Win32
+
+''' <summary>
+''' Reads, writes and deletes named values under HKEY_CURRENT_USER keys, returning a result instead
+''' of throwing on failure.
+''' </summary>
+Module Module_Reg
+
+    ''' <summary>
+    ''' A missing key is created. A missing value is stored with the default Value and that default
+    ''' is returned. Any error also returns Value.
+    ''' </summary>
+    Public Function ReadData(ByVal Key As String, ByVal Name As String, ByVal Value As Object) As Object
+        Try
+            ReadData = Registry.CurrentUser.CreateSubKey(Key).GetValue(Name)
+            If ReadData Is Nothing Then
+                Registry.CurrentUser.CreateSubKey(Key).SetValue(Name, Value)
+                ReadData = Value
+            Else
+                Registry.CurrentUser.Close()
+            End If
+        Catch
+            Return Value
+        End Try
+    End Function
+
+    Public Function WriteData(ByVal Key As String, ByVal Name As String, ByVal Value As Object) As Boolean
+        Try
+            Registry.CurrentUser.CreateSubKey(Key).SetValue(Name, Value)
+            Registry.CurrentUser.Close()
+            Return True
+        Catch ex As Exception
+            Return False
+        End Try
+    End Function
+
+    Public Function DeleteData(ByVal Key As String, ByVal Name As String) As Boolean
+        Try
+            ' OpenSubKey returns Nothing for a missing key, so this line throws in that case and
+            ' the function returns False.
+            Registry.CurrentUser.OpenSubKey(Key, True).DeleteValue(Name)
+            Registry.CurrentUser.Close()
+            Return True
+        Catch
+            Return False
+        End Try
+    End Function
+End Module
