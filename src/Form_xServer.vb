@@ -227,9 +227,9 @@ Public Class Form_xServer
                 p_01.xPass = Data_01.Read(4)
 
                 List_01.Add(p_01)
-
-                Label_04.Text = "데이터 : " & Format(List_01.Count, "#,##0")
             Loop
+
+            Label_04.Text = "데이터 : " & Format(List_01.Count, "#,##0")
         Else
             ShowMessage(Me, "알림", "데이터베이스에 연결할 수 없습니다.", "", True)
         End If
