@@ -132,7 +132,8 @@ Namespace AxMSTSCLib
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
             If LoggedIn Then
-                TextRenderer.DrawText(e.Graphics, Server & vbCrLf & UserName, Font, ClientRectangle, ForeColor, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+                e.Graphics.Clear(Color.SteelBlue)
+                TextRenderer.DrawText(e.Graphics, Server & vbCrLf & UserName, Font, ClientRectangle, Color.White, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
             End If
         End Sub
 

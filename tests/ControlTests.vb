@@ -1,7 +1,3 @@
-Imports System.ComponentModel
-Imports System.Net
-Imports System.Net.Sockets
-
 ''' <summary>
 ''' 서버 제어 (Form_xControl) with the remote desktop stand-in; a listener on 127.0.0.1:3389 plays the
 ''' remote machine.
@@ -75,91 +71,86 @@ Public Class ControlTests
                End Sub)
     End Sub
 
-    <Fact>
-    Public Sub Connect_ToReachableServer_LogsInAndShowsTheSession()
+    ''' <summary>
+    ''' Runs Test with the one server 가 at 127.0.0.1, while a listener there on port 3389 plays the
+    ''' remote machine; then disconnects and turns both settings off again.
+    ''' </summary>
+    Private Sub WithRemote(Test As Action)
         Dim Remote As New TcpListener(IPAddress.Loopback, 3389)
         Remote.Start()
         Try
             Servers("가|127.0.0.1")
-            Dim Seen = Statuses()
-            Ui.Run(Sub()
-                       SelectRow(0)
-                       Click(View.Ux_02)
-                   End Sub)
-            Assert.True(WaitFor(AddressOf LoggedIn))
-            Assert.Equal({"연결중", "연결 완료", "로그인 완료"}, Seen)
+            Test()
         Finally
+            Software.DConnect = False
+            Software.Confirm = False
             Ui.Run(Sub() Click(View.Ux_03))
             Remote.Stop()
         End Try
+    End Sub
+
+    Private Sub ConnectFirst()
+        Ui.Run(Sub()
+                   SelectRow(0)
+                   Click(View.Ux_02)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Connect_ToReachableServer_LogsInAndShowsTheSession()
+        WithRemote(Sub()
+                       Dim Seen = Statuses()
+                       ConnectFirst()
+                       Assert.True(WaitFor(AddressOf LoggedIn))
+                       Assert.Equal({"연결중", "연결 완료", "로그인 완료"}, Seen)
+                   End Sub)
     End Sub
 
     <Fact>
     Public Sub DoubleClick_ConnectsOnlyWhenTheSettingIsOn()
-        Dim Remote As New TcpListener(IPAddress.Loopback, 3389)
-        Remote.Start()
-        Try
-            Servers("가|127.0.0.1")
-            Dim Seen = Statuses()
-            For Each Setting In {False, True}
-                Ui.Run(Sub()
-                           Software.DConnect = Setting
-                           SelectRow(0)
-                           Raise(View.Grid_01, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, 0))
-                       End Sub)
-                Assert.Equal(Setting, WaitFor(AddressOf LoggedIn, 2))
-            Next
-            Assert.Equal("연결중", Seen(0))
-        Finally
-            Ui.Run(Sub() Click(View.Ux_03))
-            Software.DConnect = False
-            Remote.Stop()
-        End Try
+        WithRemote(Sub()
+                       For Each Setting In {False, True}
+                           Ui.Run(Sub()
+                                      Software.DConnect = Setting
+                                      SelectRow(0)
+                                      Raise(View.Grid_01, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, 0))
+                                  End Sub)
+                           Assert.Equal(Setting, WaitFor(AddressOf LoggedIn, 2))
+                       Next
+                   End Sub)
     End Sub
 
     <Fact>
     Public Sub Disconnect_ClearsStatus_AndAsksFirstWhenTheSettingIsOn()
-        Dim Remote As New TcpListener(IPAddress.Loopback, 3389)
-        Remote.Start()
-        Try
-            Servers("가|127.0.0.1")
-            Ui.Run(Sub()
-                       SelectRow(0)
-                       Click(View.Ux_02)
+        WithRemote(Sub()
+                       ConnectFirst()
+                       Assert.True(WaitFor(AddressOf LoggedIn))
+                       Dim Asked = ""
+                       Ui.Run(Sub()
+                                  Software.Confirm = True
+                                  Answer(Of Form_Quetion)(Sub(Prompt)
+                                                              Asked = Prompt.Label_01.Text
+                                                              Click(Prompt.Ux_Cancel)
+                                                          End Sub)
+                                  Click(View.Ux_03)
+                              End Sub)
+                       Assert.Equal("서버 연결을 해제합니다.", Asked)
+                       Assert.Equal("1", Ui.Run(Function() View.List_01(0).xState))
+                       Ui.Run(Sub()
+                                  Answer(Of Form_Quetion)(Sub(Prompt) Click(Prompt.Ux_Ok))
+                                  Click(View.Ux_03)
+                                  Assert.Equal("0", View.List_01(0).xState)
+                                  Assert.Equal("", View.List_01(0).xData)
+                                  Assert.False(View.Panel_05.Visible)
+                              End Sub)
                    End Sub)
-            Assert.True(WaitFor(AddressOf LoggedIn))
-            Dim Asked = ""
-            Ui.Run(Sub()
-                       Software.Confirm = True
-                       Answer(Of Form_Quetion)(Sub(Prompt)
-                                                   Asked = Prompt.Label_01.Text
-                                                   Click(Prompt.Ux_Cancel)
-                                               End Sub)
-                       Click(View.Ux_03)
-                   End Sub)
-            Assert.Equal("서버 연결을 해제합니다.", Asked)
-            Assert.Equal("1", Ui.Run(Function() View.List_01(0).xState))
-            Ui.Run(Sub()
-                       Answer(Of Form_Quetion)(Sub(Prompt) Click(Prompt.Ux_Ok))
-                       Click(View.Ux_03)
-                       Assert.Equal("0", View.List_01(0).xState)
-                       Assert.Equal("", View.List_01(0).xData)
-                       Assert.False(View.Panel_05.Visible)
-                   End Sub)
-        Finally
-            Software.Confirm = False
-            Remote.Stop()
-        End Try
     End Sub
 
     <Fact>
     Public Sub Connect_ToUnreachableServer_EndsWithStatusClearedAndNoSession()
         Servers("가|127.0.0.1")
         Dim Seen = Statuses()
-        Ui.Run(Sub()
-                   SelectRow(0)
-                   Click(View.Ux_02)
-               End Sub)
+        ConnectFirst()
         Assert.True(WaitFor(Function() Seen.Count = 2))
         Threading.Thread.Sleep(700)
         Assert.Equal({"연결중", ""}, Seen)

@@ -16,6 +16,15 @@ Public Class ServerTests
         Data.Exit()
     End Sub
 
+    ''' <summary>
+    ''' A new database holding the named servers, shown in 관리 as its side button shows it.
+    ''' </summary>
+    Private Sub Manage(ParamArray Servers As String())
+        Ui.Run(Sub() NewDatabase())
+        Store(Servers)
+        Ui.Run(Sub() Click(Main.Ux_02))
+    End Sub
+
     Private Function Names() As String()
         Return Ui.Run(Function() View.List_01.Select(Function(Item) Item.xName).ToArray())
     End Function
@@ -43,9 +52,7 @@ Public Class ServerTests
 
     <Fact>
     Public Sub ManageAndSearch_ListServersByName_WithCount()
-        Ui.Run(Sub() NewDatabase())
-        Store("나", "가")
-        Ui.Run(Sub() Click(Main.Ux_02))
+        Manage("나", "가")
         Assert.Equal({"가", "나"}, Names())
         Store("다")
         Ui.Run(Sub() Click(View.Ux_02))
@@ -55,8 +62,7 @@ Public Class ServerTests
 
     <Fact>
     Public Sub Save_WithAnEmptyField_NamesTheFirstOne_AndStoresNothing()
-        Ui.Run(Sub() NewDatabase())
-        Ui.Run(Sub() Click(Main.Ux_02))
+        Manage()
         Dim Cases = {({"", "", "", ""}, "서버 이름이 없습니다."),
                      ({"웹", " ", "", ""}, "서버 아이피가 없습니다."),
                      ({"웹", "10.0.0.1", "", "x"}, "서버 아이디가 없습니다."),
@@ -75,8 +81,7 @@ Public Class ServerTests
 
     <Fact>
     Public Sub New_ThenSave_InsertsAsTyped_AndBothListsShowIt()
-        Ui.Run(Sub() NewDatabase())
-        Ui.Run(Sub() Click(Main.Ux_02))
+        Manage()
         Assert.Equal("데이터를 저장했습니다.", Ui.Run(Function()
                                                   Fill("기존", "10.0.0.9", "a", "b")
                                                   Click(View.Ux_01)
@@ -91,9 +96,7 @@ Public Class ServerTests
 
     <Fact>
     Public Sub ClickRow_FillsFields_ThenSaveUpdatesThatServer()
-        Ui.Run(Sub() NewDatabase())
-        Store("가", "나")
-        Ui.Run(Sub() Click(Main.Ux_02))
+        Manage("가", "나")
         Assert.Equal("데이터를 수정했습니다.", Ui.Run(Function()
                                                   SelectRow(1)
                                                   Assert.Equal("나", View.Text_01.Text)
@@ -107,9 +110,7 @@ Public Class ServerTests
 
     <Fact>
     Public Sub Delete_NeedsARow_AndDeletesOnlyWhenConfirmed()
-        Ui.Run(Sub() NewDatabase())
-        Store("가", "나")
-        Ui.Run(Sub() Click(Main.Ux_02))
+        Manage("가", "나")
         Assert.Equal("삭제할 서버를 선택하세요.", Ui.Run(Function()
                                                    Click(View.Ux_01)
                                                    Return Notice(View.Ux_04)
@@ -136,8 +137,7 @@ Public Class ServerTests
 
     <Fact>
     Public Sub Save_WhenTheStatementFails_SaysSo()
-        Ui.Run(Sub() NewDatabase())
-        Ui.Run(Sub() Click(Main.Ux_02))
+        Manage()
         Dim Data As New Class_Data
         Data.Connect()
         Data.Execute("Drop Table TB_Server")
@@ -151,9 +151,7 @@ Public Class ServerTests
 
     <Fact>
     Public Sub Search_WithNoDatabaseFile_SaysSo_AndListsNothing()
-        Ui.Run(Sub() NewDatabase())
-        Store("가")
-        Ui.Run(Sub() Click(Main.Ux_02))
+        Manage("가")
         Software.Connect = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & IO.Path.Combine(IO.Path.GetTempPath(), "Missing.\Data.mdb")
         Assert.Equal("데이터베이스에 연결할 수 없습니다.", Ui.Run(Function() Notice(View.Ux_02)))
         Assert.Empty(Names())

@@ -1,6 +1,3 @@
-Imports System.Diagnostics
-Imports System.IO
-
 Public Class StartTests
 
     Private Const Key = "Software\SOLTATO\Server Control"

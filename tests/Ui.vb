@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports System.Threading
-
 ''' <summary>
 ''' Runs the program's forms on one UI thread shared by all tests, as the program runs them on its
 ''' own thread: the default form instances belong to the thread that first uses them. The helpers
