@@ -25,11 +25,11 @@ End Namespace
 
 Namespace AxMSTSCLib
 
+    ''' <summary>
+    ''' The stand-in never fails a logon or fatally, so these two carry nothing; the program's
+    ''' handlers only name their types.
+    ''' </summary>
     Public Class IMsTscAxEvents_OnLogonErrorEvent
-        Public ReadOnly lError As Integer
-        Public Sub New(lError As Integer)
-            Me.lError = lError
-        End Sub
     End Class
 
     ''' <summary>
@@ -43,10 +43,6 @@ Namespace AxMSTSCLib
     End Class
 
     Public Class IMsTscAxEvents_OnFatalErrorEvent
-        Public ReadOnly errorCode As Integer
-        Public Sub New(errorCode As Integer)
-            Me.errorCode = errorCode
-        End Sub
     End Class
 
     Public Class AxMsRdpClient9NotSafeForScripting

@@ -22,7 +22,7 @@ Public Class StartTests
         Dim Values = Path.Combine(Home, ".mono/registry/CurrentUser/software/soltato/server control")
         Directory.CreateDirectory(Values)
         File.WriteAllText(Path.Combine(Values, "values.xml"), "<values><value name=""Install"" type=""string"">" & Format(Now.AddDays(-3), "yyyyMMdd") & "</value></values>")
-        Using Screen = NewDisplay(), App = Launch(Home, Screen)
+        Using Screen As New Display(), App = Launch(Home, Screen)
             ' The notice closes on Enter; the program must then end without showing its window.
             Assert.True(EndsWhileAnswering(App, Screen, Nothing))
             Assert.Equal(0, App.ExitCode)
@@ -42,7 +42,7 @@ Public Class StartTests
         Assert.Equal("프로그램을 종료합니다.", Asked)
         Assert.True(Ui.Run(Function() Main.Visible))
 
-        Using Screen = NewDisplay(), App = Launch(NewHome(), Screen)
+        Using Screen As New Display(), App = Launch(NewHome(), Screen)
             Xdotool(Screen, "search --sync --onlyvisible --name ""^SERVER CONTROL$""")
             ' The 952 x 634 window opens centred on the 1280 x 1024 screen; the close button's centre
             ' is at (937, 15) in it.
@@ -144,10 +144,6 @@ Public Class StartTests
             Server.Kill()
         End Sub
     End Class
-
-    Private Shared Function NewDisplay() As Display
-        Return New Display()
-    End Function
 
     ''' <summary>
     ''' Starts App.exe under Mono on Screen as a new user whose home is Home.
