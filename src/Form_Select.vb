@@ -80,6 +80,7 @@ Public Class Form_Select
         ' CellBorderStyle is None, so this outline is the only separator between rows.
         Dim NewRect As Rectangle = New Rectangle(e.RowBounds.Left, e.RowBounds.Top, e.RowBounds.Width - 0, e.RowBounds.Height - 0)
         e.Graphics.DrawRectangle(REML, NewRect)
+        REML.Dispose()
     End Sub
 
     Private Sub Grid_01_CellPainting(sender As Object, e As DataGridViewCellPaintingEventArgs) Handles Grid_01.CellPainting
@@ -98,7 +99,9 @@ Public Class Form_Select
             Dim W = e.CellBounds.Width - (e.CellStyle.Padding.Left + e.CellStyle.Padding.Right)
             Dim H = e.CellStyle.Padding.Top + e.CellStyle.Padding.Bottom + 12
 
-            .FillRectangle(New SolidBrush(BackColor), e.CellBounds)
+            Using BackBrush As New SolidBrush(BackColor)
+                .FillRectangle(BackBrush, e.CellBounds)
+            End Using
 
             ' Only column 1 gets text; column 0 is a 5-pixel strip that gets just the background
             ' fill.
@@ -106,6 +109,7 @@ Public Class Form_Select
                 Case 1
                     TextRenderer.DrawText(e.Graphics, Bind_Data(e.RowIndex).Data, Font, New Rectangle(X, Y, W, H), ForeColor, TextFormatFlags.PreserveGraphicsClipping Or TextFormatFlags.EndEllipsis)
             End Select
+            Font.Dispose()
 
             ' Suppresses the grid's default cell painting, so only the custom fill and text
             ' appear.

@@ -27,7 +27,9 @@ Public Class Form_xControl
     ''' borders are turned off.
     ''' </summary>
     Private Sub Data_RowPostPaint(sender As Object, e As DataGridViewRowPostPaintEventArgs) Handles Grid_01.RowPostPaint
-        e.Graphics.DrawRectangle(New Pen(Color.FromArgb(80, 80, 80)), e.RowBounds)
+        Using xPen As New Pen(Color.FromArgb(80, 80, 80))
+            e.Graphics.DrawRectangle(xPen, e.RowBounds)
+        End Using
     End Sub
     ''' <summary>
     ''' Paints every data cell by hand and sets Handled, so the grid's default text never shows.
@@ -50,7 +52,9 @@ Public Class Form_xControl
             Dim Width As Integer = e.CellBounds.Width - (e.CellStyle.Padding.Left + e.CellStyle.Padding.Right)
             Dim Height As Integer = e.CellStyle.Padding.Top + e.CellStyle.Padding.Bottom + 12
 
-            .FillRectangle(New SolidBrush(xColorBack), e.CellBounds)
+            Using xBrush As New SolidBrush(xColorBack)
+                .FillRectangle(xBrush, e.CellBounds)
+            End Using
 
             Select Case e.ColumnIndex
                 Case 0
@@ -62,12 +66,14 @@ Public Class Form_xControl
                         xIcon.MakeTransparent(Color.FromArgb(255, 255, 255))
 
                         .DrawImage(xIcon, PosX + 6, PosY + 6, 13, 13)
+                        xIcon.Dispose()
                     Else
                         Dim xIcon As Bitmap
                         xIcon = Resource_UI.상태_미확인
                         xIcon.MakeTransparent(Color.FromArgb(255, 255, 255))
 
                         .DrawImage(xIcon, PosX + 6, PosY + 6, 13, 13)
+                        xIcon.Dispose()
                     End If
 
                 Case 1
@@ -79,6 +85,7 @@ Public Class Form_xControl
                     TextRenderer.DrawText(e.Graphics, List_01(e.RowIndex).xData & "  ", xFont, New Rectangle(PosX + 2, PosY + 26, Width, Height), xColorText, TextFormatFlags.PreserveGraphicsClipping Or TextFormatFlags.Right)
 
             End Select
+            xFont.Dispose()
 
             e.Handled = True
         End With
@@ -346,7 +353,7 @@ Public Class Form_xControl
         For xLoop = 0 To List_01.Count - 1
             Try
                 With List_01(xLoop).xClient
-                    .UpdateSessionDisplaySettings(CUInt(.Width), CUInt(.Height), CUInt(.Width), CUInt(.Height), 0, 96, 96)
+                    .UpdateSessionDisplaySettings(CUInt(.Width), CUInt(.Height), CUInt(.Width), CUInt(.Height), 0, 100, 100)
                 End With
             Catch
             End Try

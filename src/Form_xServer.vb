@@ -121,14 +121,14 @@ Public Class Form_xServer
     Private Sub Panel_Paint(sender As Object, e As PaintEventArgs) Handles Panel_05.Paint, Panel_04.Paint, Panel_03.Paint, Panel_02.Paint
         With e.Graphics
             ControlPaint.DrawBorder(e.Graphics, sender.ClientRectangle, Color.FromArgb(91, 106, 125), ButtonBorderStyle.Dashed)
-
-            .Dispose()
         End With
     End Sub
 
     Private Sub Data_RowPostPaint(sender As Object, e As DataGridViewRowPostPaintEventArgs) Handles Grid_01.RowPostPaint
         ' 데이터 : 행 마지막 작업
-        e.Graphics.DrawRectangle(New Pen(Color.FromArgb(80, 80, 80)), e.RowBounds)
+        Using Pen1 As New Pen(Color.FromArgb(80, 80, 80))
+            e.Graphics.DrawRectangle(Pen1, e.RowBounds)
+        End Using
     End Sub
 
     Private Sub Grid_01_CellPainting(sender As Object, e As DataGridViewCellPaintingEventArgs) Handles Grid_01.CellPainting
@@ -144,7 +144,9 @@ Public Class Form_xServer
                 Dim Height = e.CellStyle.Padding.Top + e.CellStyle.Padding.Bottom + 12
 
                 ' 사각형 (색상) : 그리기
-                .FillRectangle(New SolidBrush(Back), e.CellBounds)
+                Using Brush1 As New SolidBrush(Back)
+                    .FillRectangle(Brush1, e.CellBounds)
+                End Using
 
                 Select Case e.ColumnIndex
                     Case 0 ' 상태
@@ -155,6 +157,7 @@ Public Class Form_xServer
 
                             ' 이미지 : 그리기
                             .DrawImage(p_01, Left + 4, Top - 1, 13, 13)
+                            p_01.Dispose()
                         End If
                     Case 1 ' 데이터
                         ' 스트링 : 그리기
@@ -169,6 +172,7 @@ Public Class Form_xServer
                         ' 스트링 : 그리기
                         TextRenderer.DrawText(e.Graphics, List_01(e.RowIndex).xPass, Font1, New Rectangle(Left, Top, Width, Height), Fore, TextFormatFlags.PreserveGraphicsClipping Or TextFormatFlags.EndEllipsis)
                 End Select
+                Font1.Dispose()
 
                 e.Handled = True
             End With

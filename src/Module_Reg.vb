@@ -12,13 +12,15 @@ Module Module_Reg
     ''' </summary>
     Public Function ReadData(ByVal Key As String, ByVal Name As String, ByVal Value As Object) As Object
         Try
-            ReadData = Registry.CurrentUser.CreateSubKey(Key).GetValue(Name)
-            If ReadData Is Nothing Then
-                Registry.CurrentUser.CreateSubKey(Key).SetValue(Name, Value)
-                ReadData = Value
-            Else
-                Registry.CurrentUser.Close()
-            End If
+            Using xKey As RegistryKey = Registry.CurrentUser.CreateSubKey(Key)
+                ReadData = xKey.GetValue(Name)
+                If ReadData Is Nothing Then
+                    xKey.SetValue(Name, Value)
+                    ReadData = Value
+                Else
+                    Registry.CurrentUser.Close()
+                End If
+            End Using
         Catch
             Return Value
         End Try
@@ -26,7 +28,9 @@ Module Module_Reg
 
     Public Function WriteData(ByVal Key As String, ByVal Name As String, ByVal Value As Object) As Boolean
         Try
-            Registry.CurrentUser.CreateSubKey(Key).SetValue(Name, Value)
+            Using xKey As RegistryKey = Registry.CurrentUser.CreateSubKey(Key)
+                xKey.SetValue(Name, Value)
+            End Using
             Registry.CurrentUser.Close()
             Return True
         Catch ex As Exception
@@ -36,9 +40,11 @@ Module Module_Reg
 
     Public Function DeleteData(ByVal Key As String, ByVal Name As String) As Boolean
         Try
-            ' OpenSubKey returns Nothing for a missing key, so this line throws in that case and
+            ' OpenSubKey returns Nothing for a missing key, so DeleteValue throws in that case and
             ' the function returns False.
-            Registry.CurrentUser.OpenSubKey(Key, True).DeleteValue(Name)
+            Using xKey As RegistryKey = Registry.CurrentUser.OpenSubKey(Key, True)
+                xKey.DeleteValue(Name)
+            End Using
             Registry.CurrentUser.Close()
             Return True
         Catch
