@@ -26,12 +26,12 @@ Public Class Form_Select
     ''' </summary>
     Private Bind_Data As New BindingList(Of BindInfo)
 
-    Private Sub Form_Question_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Form_Select_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         xMemory()
         Dispose()
     End Sub
 
-    Private Sub Form_Question_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub Form_Select_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then
             Result = String.Empty
             Me.Close()

@@ -16,7 +16,7 @@ Public Class Form_Setting
     End Sub
 
     '// 폼 종료
-    Private Sub Form_Login_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Form_Setting_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         xMemory()
         Me.Dispose()
     End Sub

@@ -14,7 +14,7 @@ Public Class Form_xControl
     ''' Binds the grid to List_01 before Search fills it, so every row the grid paints maps by index
     ''' to the server item at the same position.
     ''' </summary>
-    Private Sub Form_xMonitor_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Form_xControl_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Grid_01.DataSource = List_01
 
         DoubleBuffer(Panel_01)
@@ -373,8 +373,8 @@ Public Class Form_xControl
                     .xState = Code
                     .xData = Data
 
-                    ' Writing the item back through the BindingList indexer raises a change
-                    ' notification. It also stores the edits if ServerType is a value type.
+                    ' ServerType is a value type, so the edits are kept only by writing the item back
+                    ' through the BindingList indexer, which also raises a change notification.
                     List_01(xLoop) = xItem
 
                     Exit For

@@ -3,7 +3,7 @@ Imports System.ComponentModel
 Public Class Form_xServer
     Public List_01 As New BindingList(Of ServerType)
 
-    Private Sub Form_xService_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Form_xServer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' 그리드 : 출력
         Grid_01.DataSource = List_01
         ' 더블 버퍼 : 설정
@@ -134,9 +134,9 @@ Public Class Form_xServer
     Private Sub Grid_01_CellPainting(sender As Object, e As DataGridViewCellPaintingEventArgs) Handles Grid_01.CellPainting
         If e.RowIndex >= 0 Then
             With e.Graphics
-                Dim Tmp As Boolean = (e.State And DataGridViewElementStates.Selected) = DataGridViewElementStates.Selected
-                Dim Fore As Color = IIf(Tmp = True, Color.White, Color.White)
-                Dim Back As Color = IIf(Tmp = True, Color.FromArgb(51, 153, 255), Color.FromArgb(98, 98, 98))
+                Dim Selected As Boolean = (e.State And DataGridViewElementStates.Selected) = DataGridViewElementStates.Selected
+                Dim Fore As Color = IIf(Selected = True, Color.White, Color.White)
+                Dim Back As Color = IIf(Selected = True, Color.FromArgb(51, 153, 255), Color.FromArgb(98, 98, 98))
                 Dim Font1 As New Font("굴림", 9)
                 Dim Left = e.CellBounds.Left + e.CellStyle.Padding.Left + 2
                 Dim Top = e.CellBounds.Top + e.CellStyle.Padding.Top + 7
@@ -150,7 +150,7 @@ Public Class Form_xServer
 
                 Select Case e.ColumnIndex
                     Case 0 ' 상태
-                        If Tmp = True Then
+                        If Selected = True Then
                             Dim p_01 As Bitmap = Resource_UI.상태_선택
 
                             p_01.MakeTransparent(Color.FromArgb(255, 255, 255))

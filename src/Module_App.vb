@@ -157,14 +157,14 @@ Public Module Module_App
     End Sub
     Public Sub DoubleBuffer(View As ListView)
 
-        Dim piGrid As PropertyInfo = View.GetType.GetProperty("DoubleBuffered", BindingFlags.NonPublic Or BindingFlags.Instance)
-        piGrid.SetValue(View, True, Nothing)
+        Dim piView As PropertyInfo = View.GetType.GetProperty("DoubleBuffered", BindingFlags.NonPublic Or BindingFlags.Instance)
+        piView.SetValue(View, True, Nothing)
 
     End Sub
     Public Sub DoubleBuffer(Panel As Panel)
 
-        Dim piGrid As PropertyInfo = Panel.GetType.GetProperty("DoubleBuffered", BindingFlags.NonPublic Or BindingFlags.Instance)
-        piGrid.SetValue(Panel, True, Nothing)
+        Dim piPanel As PropertyInfo = Panel.GetType.GetProperty("DoubleBuffered", BindingFlags.NonPublic Or BindingFlags.Instance)
+        piPanel.SetValue(Panel, True, Nothing)
 
     End Sub
 
@@ -183,10 +183,9 @@ Public Module Module_App
             Dim StyleEx = GetWindowLong(Child.Handle, GWL_EXSTYLE)
             StyleEx = StyleEx And Not WS_EX_CLIENTEDGE
             SetWindowLong(Child.Handle, GWL_EXSTYLE, StyleEx)
-            ' 567 is the sum of the SWP_ constants above (1+2+4+16+32+512). The window keeps its
-            ' size, position and z-order, and only its frame is recalculated so the removed edge
-            ' disappears.
-            SetWindowPos(Flat.Handle, IntPtr.Zero, 0, 0, 0, 0, 567)
+            ' The window keeps its size, position and z-order, and only its frame is recalculated so
+            ' the removed edge disappears.
+            SetWindowPos(Flat.Handle, IntPtr.Zero, 0, 0, 0, 0, SWP_NOSIZE Or SWP_NOMOVE Or SWP_NOZORDER Or SWP_NOACTIVATE Or SWP_FRAMECHANGED Or SWP_NOOWNERZORDER)
             Flat.BackColor = Color.FromArgb(38, 38, 38)
 
             Exit For
