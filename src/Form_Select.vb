@@ -76,11 +76,10 @@ Public Class Form_Select
     End Sub
 
     Private Sub Data_RowPostPaint(sender As Object, e As DataGridViewRowPostPaintEventArgs) Handles Grid_01.RowPostPaint
-        Dim REML As Pen = New Pen(Color.FromArgb(80, 80, 80))
+        Dim RowPen As Pen = New Pen(Color.FromArgb(80, 80, 80))
         ' CellBorderStyle is None, so this outline is the only separator between rows.
-        Dim NewRect As Rectangle = New Rectangle(e.RowBounds.Left, e.RowBounds.Top, e.RowBounds.Width - 0, e.RowBounds.Height - 0)
-        e.Graphics.DrawRectangle(REML, NewRect)
-        REML.Dispose()
+        e.Graphics.DrawRectangle(RowPen, e.RowBounds)
+        RowPen.Dispose()
     End Sub
 
     Private Sub Grid_01_CellPainting(sender As Object, e As DataGridViewCellPaintingEventArgs) Handles Grid_01.CellPainting

@@ -404,7 +404,7 @@ Public Class Form_xControl
             Using b As New Bitmap(Dest.Width, Dest.Height, Imaging.PixelFormat.Format32bppArgb)
                 Using g As Graphics = Graphics.FromImage(b)
                     Dim ComDc As Integer = GetDC(Dest.Handle)
-                    BitBlt(g.GetHdc, 0, 0, CType(Dest.Width, Integer), CType(Dest.Height, Integer), ComDc, 0, 0, 1087111200)
+                    BitBlt(g.GetHdc, 0, 0, Dest.Width, Dest.Height, ComDc, 0, 0, 1087111200)
                     g.ReleaseHdc()
                     ReleaseDC(Dest.Handle, ComDc)
                 End Using
